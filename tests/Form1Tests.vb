@@ -1,7 +1,3 @@
-Imports Microsoft.Win32
-Imports USB_включение_отключение
-Imports Xunit
-
 Public Class Form1Tests
     Const UsbStor As String = "System\CurrentControlSet\Services\USBSTOR"
     Const Policies As String = "System\CurrentControlSet\Control\StorageDevicePolicies"
