@@ -18,6 +18,7 @@ Public Class Form1
 
         Regkey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(Regpath, True) 'регистрируем путь реестра , параметры , подразделы 
         Gvalue = Regkey.GetValue("Start") 'значение ключа реестра , GetValue позволяет вернуть значения
+        Regkey.Close()
         ' Start 3 means enabled and 4 disabled; any other value leaves both buttons unchecked.
         If Gvalue = 3 Then
             RadioButtonenable.Checked = True
@@ -40,6 +41,7 @@ Public Class Form1
                 RadioButtonreadwrite.Checked = True
 
             End If
+            RegKey2.Close()
 
         Catch ex As System.NullReferenceException
         End Try
@@ -71,7 +73,8 @@ Public Class Form1
 
     Private Sub ButtonOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOk.Click
         Regkey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(Regpath, True)
-        Regkey.SetValue("Start", rValue) '' устанавливаем значение параметра в реестре
+        If rValue <> 0 Then Regkey.SetValue("Start", rValue) '' устанавливаем значение параметра в реестре
+        Regkey.Close()
         ' GroupBox2 is enabled only while USB is enabled, so WriteProtect is written only in that
         ' state.
         If GroupBox2.Enabled = True Then
@@ -79,9 +82,11 @@ Public Class Form1
             RegKey2 = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(ReadAndWriteRegPath2, True) 'обработка ключа реестра 
             ' StorageDevicePolicies may not exist yet, and OpenSubKey on the next line returns
             ' Nothing for a missing key, so the subkey is created first.
-            RegKey2.CreateSubKey("StorageDevicePolicies")
+            RegKey2.CreateSubKey("StorageDevicePolicies").Close()
+            RegKey2.Close()
             RegKey2 = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(ReadAndWriteRegPath, True)
             RegKey2.SetValue("WriteProtect", rsvalue)
+            RegKey2.Close()
 
         End If
         If rValue = 3 And rsvalue = 1 Then
