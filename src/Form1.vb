@@ -1,10 +1,10 @@
 Public Class Form1
     ''' <summary>
-    ''' rValue holds the Start value to save (3 or 4), rsvalue the WriteProtect value (1 or 0).
+    ''' StartValue holds the Start value to save (3 or 4), WriteProtectValue the WriteProtect value (1 or 0).
     ''' </summary>
-    Dim rValue, rsvalue As Integer 'rValue - переменная для  GroupBox1 rsvalue - переменная для GroupBox2
+    Dim StartValue, WriteProtectValue As Integer 'StartValue - переменная для  GroupBox1 WriteProtectValue - переменная для GroupBox2
     Dim Regkey, RegKey2 As Microsoft.Win32.RegistryKey ' Regkey - ключ реестра , RegKey2 - ключ реестра
-    Dim Gvalue, tvalue As Integer 'Gvalue - значение из ключа реестра , tvalue - значение из ключа реестра
+    Dim SavedStart, SavedWriteProtect As Integer 'SavedStart - значение из ключа реестра , SavedWriteProtect - значение из ключа реестра
     Dim Regpath As String = "System\CurrentControlSet\Services\USBSTOR"
     Dim ReadAndWriteRegPath2 As String = "System\CurrentControlSet\Control"
     Dim ReadAndWriteRegPath As String = "System\CurrentControlSet\Control\StorageDevicePolicies"
@@ -17,13 +17,13 @@ Public Class Form1
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
         Regkey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(Regpath, True) 'регистрируем путь реестра , параметры , подразделы 
-        Gvalue = Regkey.GetValue("Start") 'значение ключа реестра , GetValue позволяет вернуть значения
+        SavedStart = Regkey.GetValue("Start") 'значение ключа реестра , GetValue позволяет вернуть значения
         Regkey.Close()
         ' Start 3 means enabled and 4 disabled; any other value leaves both buttons unchecked.
-        If Gvalue = 3 Then
+        If SavedStart = 3 Then
             RadioButtonenable.Checked = True
 
-        ElseIf Gvalue = 4 Then
+        ElseIf SavedStart = 4 Then
             RadioButtondisable.Checked = True
         End If
         ' для второго радио групбокса
@@ -33,11 +33,11 @@ Public Class Form1
         ' is swallowed, leaving both read/write buttons unchecked. A missing WriteProtect value
         ' converts to 0 and selects read-write.
         Try
-            tvalue = RegKey2.GetValue("WriteProtect")
+            SavedWriteProtect = RegKey2.GetValue("WriteProtect")
 
-            If tvalue = 1 Then
+            If SavedWriteProtect = 1 Then
                 RadioButtonreadonly.Checked = True
-            ElseIf tvalue = 0 Then
+            ElseIf SavedWriteProtect = 0 Then
                 RadioButtonreadwrite.Checked = True
 
             End If
@@ -51,29 +51,29 @@ Public Class Form1
 
     Private Sub RadioButtonenable_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonenable.CheckedChanged
         GroupBox2.Enabled = True
-        rValue = 3 'значение переменной для сохраннения 
+        StartValue = 3 'значение переменной для сохраннения 
     End Sub
 
     Private Sub RadioButtondisable_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtondisable.CheckedChanged
         GroupBox2.Enabled = False
-        rValue = 4  'значение переменной для сохраннения 
+        StartValue = 4  'значение переменной для сохраннения 
     End Sub
 
     Private Sub RadioButtonreadonly_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonreadonly.CheckedChanged
 
-        rsvalue = 1  'значение переменной для сохраннения 
+        WriteProtectValue = 1  'значение переменной для сохраннения 
 
     End Sub
 
     Private Sub RadioButtonreadwrite_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonreadwrite.CheckedChanged
 
-        rsvalue = 0  'значение переменной для сохраннения 
+        WriteProtectValue = 0  'значение переменной для сохраннения 
 
     End Sub
 
     Private Sub ButtonOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOk.Click
         Regkey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(Regpath, True)
-        If rValue <> 0 Then Regkey.SetValue("Start", rValue) '' устанавливаем значение параметра в реестре
+        If StartValue <> 0 Then Regkey.SetValue("Start", StartValue) '' устанавливаем значение параметра в реестре
         Regkey.Close()
         ' GroupBox2 is enabled only while USB is enabled, so WriteProtect is written only in that
         ' state.
@@ -85,12 +85,12 @@ Public Class Form1
             RegKey2.CreateSubKey("StorageDevicePolicies").Close()
             RegKey2.Close()
             RegKey2 = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(ReadAndWriteRegPath, True)
-            RegKey2.SetValue("WriteProtect", rsvalue)
+            RegKey2.SetValue("WriteProtect", WriteProtectValue)
             RegKey2.Close()
 
         End If
-        If rValue = 3 And rsvalue = 1 Then
-        ElseIf rValue = 3 And rsvalue = 0 Then
+        If StartValue = 3 And WriteProtectValue = 1 Then
+        ElseIf StartValue = 3 And WriteProtectValue = 0 Then
 
         End If
     End Sub
