@@ -6,7 +6,7 @@ Public Class Form1
     Dim Regkey, RegKey2 As Microsoft.Win32.RegistryKey ' Regkey - ключ реестра , RegKey2 - ключ реестра
     Dim SavedStart, SavedWriteProtect As Integer 'SavedStart - значение из ключа реестра , SavedWriteProtect - значение из ключа реестра
     Dim Regpath As String = "System\CurrentControlSet\Services\USBSTOR"
-    Dim ReadAndWriteRegPath2 As String = "System\CurrentControlSet\Control"
+    Dim ControlRegPath As String = "System\CurrentControlSet\Control"
     Dim ReadAndWriteRegPath As String = "System\CurrentControlSet\Control\StorageDevicePolicies"
 
 
@@ -79,7 +79,7 @@ Public Class Form1
         ' state.
         If GroupBox2.Enabled = True Then
 
-            RegKey2 = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(ReadAndWriteRegPath2, True) 'обработка ключа реестра 
+            RegKey2 = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(ControlRegPath, True) 'обработка ключа реестра 
             ' StorageDevicePolicies may not exist yet, and OpenSubKey on the next line returns
             ' Nothing for a missing key, so the subkey is created first.
             RegKey2.CreateSubKey("StorageDevicePolicies").Close()
