@@ -47,7 +47,7 @@ Public Class Form1
         End Try
 
     End Sub
-    'Переменные задаются в обработчиках Переменные задаются в обработчиках Переменные задаются в обработчиках
+    'Переменные задаются в обработчиках
 
     Private Sub RadioButtonenable_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonenable.CheckedChanged
         GroupBox2.Enabled = True
